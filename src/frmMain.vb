@@ -99,7 +99,7 @@ Public Class frmMain
 
     Private Sub YUVParts_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudLuma.ValueChanged, nudChromaCb.ValueChanged, ChromaCr.ValueChanged
         If Working Then Exit Sub
-        Color = New YCbCrColour(Convert.ToInt32(nudLuma.Value), Convert.ToInt32(nudChromaCb.Value), Convert.ToInt32(ChromaCr.Value)).ARGB
+        Color = Color.FromArgb(Color.A, New YCbCrColour(Convert.ToInt32(nudLuma.Value), Convert.ToInt32(nudChromaCb.Value), Convert.ToInt32(ChromaCr.Value)).ARGB)
     End Sub
 
     Private Sub YCbCrSettingsChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudKb.ValueChanged, nudKr.ValueChanged, nudPrecision.ValueChanged, nudOffset.ValueChanged, nudFootRoom.ValueChanged, nudHeadRoom.ValueChanged
