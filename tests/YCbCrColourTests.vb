@@ -1,4 +1,3 @@
-Imports RGBWorker
 
 ''' <summary>The YCbCr conversion, and the main window's fields that follow it.</summary>
 Public Class YCbCrColourTests
