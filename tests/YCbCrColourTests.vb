@@ -1,4 +1,3 @@
-
 ''' <summary>The YCbCr conversion, and the main window's fields that follow it.</summary>
 Public Class YCbCrColourTests
     Implements IDisposable
