@@ -28,7 +28,9 @@ Public Class frmImage
         Dim odlg As New OpenFileDialog
         odlg.Filter = "Bilddateien |*.bmp;*.jpg;*.png;*.gif;*.jpeg;*.BMP;*.JPG;*.PNG;*.GIF;*.JPEG"
         If (odlg.ShowDialog()) = Windows.Forms.DialogResult.OK Then
-            SetImage(CType(Image.FromFile(odlg.FileName).Clone, Image))
+            Using img As Image = Image.FromFile(odlg.FileName)
+                SetImage(CType(img.Clone, Image))
+            End Using
         End If
     End Sub
 
