@@ -51,7 +51,7 @@ Partial Class frmMain
         Me.Label11 = New System.Windows.Forms.Label
         Me.Label7 = New System.Windows.Forms.Label
         Me.Label6 = New System.Windows.Forms.Label
-        Me.ChromaCr = New System.Windows.Forms.NumericUpDown
+        Me.nudChromaCr = New System.Windows.Forms.NumericUpDown
         Me.nudChromaCb = New System.Windows.Forms.NumericUpDown
         Me.nudLuma = New System.Windows.Forms.NumericUpDown
         Me.Label8 = New System.Windows.Forms.Label
@@ -76,7 +76,7 @@ Partial Class frmMain
         CType(Me.nudHeadRoom, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.nudKr, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.nudKb, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ChromaCr, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudChromaCr, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.nudChromaCb, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.nudLuma, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.grpView.SuspendLayout()
@@ -280,7 +280,7 @@ Partial Class frmMain
         'grpYCbCr
         '
         Me.grpYCbCr.Controls.Add(Me.grpYCbCrSettings)
-        Me.grpYCbCr.Controls.Add(Me.ChromaCr)
+        Me.grpYCbCr.Controls.Add(Me.nudChromaCr)
         Me.grpYCbCr.Controls.Add(Me.nudChromaCb)
         Me.grpYCbCr.Controls.Add(Me.nudLuma)
         Me.grpYCbCr.Controls.Add(Me.Label8)
@@ -422,15 +422,15 @@ Partial Class frmMain
         Me.Label6.TabIndex = 0
         Me.Label6.Text = "Kr:"
         '
-        'ChromaCr
+        'nudChromaCr
         '
-        Me.ChromaCr.Location = New System.Drawing.Point(93, 70)
-        Me.ChromaCr.Maximum = New Decimal(New Integer() {4096, 0, 0, 0})
-        Me.ChromaCr.Minimum = New Decimal(New Integer() {4096, 0, 0, -2147483648})
-        Me.ChromaCr.Name = "ChromaCr"
-        Me.ChromaCr.Size = New System.Drawing.Size(54, 20)
-        Me.ChromaCr.TabIndex = 7
-        Me.ChromaCr.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.nudChromaCr.Location = New System.Drawing.Point(93, 70)
+        Me.nudChromaCr.Maximum = New Decimal(New Integer() {4096, 0, 0, 0})
+        Me.nudChromaCr.Minimum = New Decimal(New Integer() {4096, 0, 0, -2147483648})
+        Me.nudChromaCr.Name = "nudChromaCr"
+        Me.nudChromaCr.Size = New System.Drawing.Size(54, 20)
+        Me.nudChromaCr.TabIndex = 7
+        Me.nudChromaCr.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'nudChromaCb
         '
@@ -560,7 +560,7 @@ Partial Class frmMain
         CType(Me.nudHeadRoom, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.nudKr, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.nudKb, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ChromaCr, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.nudChromaCr, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.nudChromaCb, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.nudLuma, System.ComponentModel.ISupportInitialize).EndInit()
         Me.grpView.ResumeLayout(False)
@@ -587,7 +587,7 @@ Partial Class frmMain
     Friend WithEvents btnColor As System.Windows.Forms.Button
     Friend WithEvents btnFocusKiller As System.Windows.Forms.Button
     Friend WithEvents grpYCbCr As System.Windows.Forms.GroupBox
-    Friend WithEvents ChromaCr As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudChromaCr As System.Windows.Forms.NumericUpDown
     Friend WithEvents nudChromaCb As System.Windows.Forms.NumericUpDown
     Friend WithEvents nudLuma As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label8 As System.Windows.Forms.Label

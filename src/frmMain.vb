@@ -32,7 +32,7 @@ Public Class frmMain
             Dim YUV As New YCbCrColour(value)
             nudLuma.Value = YUV.Y
             nudChromaCb.Value = YUV.Cb
-            ChromaCr.Value = YUV.Cr
+            nudChromaCr.Value = YUV.Cr
 
             Working = False
         End Set
@@ -65,7 +65,7 @@ Public Class frmMain
         nudBlue.Hexadecimal = radHex.Checked
         nudLuma.Hexadecimal = radHex.Checked
         nudChromaCb.Hexadecimal = radHex.Checked
-        ChromaCr.Hexadecimal = radHex.Checked
+        nudChromaCr.Hexadecimal = radHex.Checked
     End Sub
 
     Private Sub chkImport_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkImport.CheckedChanged
@@ -97,9 +97,9 @@ Public Class frmMain
         Color = Color.FromArgb(Convert.ToInt32(nudAlpha.Value), Convert.ToInt32(nudRed.Value), Convert.ToInt32(nudGreen.Value), Convert.ToInt32(nudBlue.Value))
     End Sub
 
-    Private Sub YUVParts_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudLuma.ValueChanged, nudChromaCb.ValueChanged, ChromaCr.ValueChanged
+    Private Sub YUVParts_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudLuma.ValueChanged, nudChromaCb.ValueChanged, nudChromaCr.ValueChanged
         If Working Then Exit Sub
-        Color = Color.FromArgb(Color.A, New YCbCrColour(Convert.ToInt32(nudLuma.Value), Convert.ToInt32(nudChromaCb.Value), Convert.ToInt32(ChromaCr.Value)).ARGB)
+        Color = Color.FromArgb(Color.A, New YCbCrColour(Convert.ToInt32(nudLuma.Value), Convert.ToInt32(nudChromaCb.Value), Convert.ToInt32(nudChromaCr.Value)).ARGB)
     End Sub
 
     Private Sub YCbCrSettingsChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudKb.ValueChanged, nudKr.ValueChanged, nudPrecision.ValueChanged, nudOffset.ValueChanged, nudFootRoom.ValueChanged, nudHeadRoom.ValueChanged

@@ -37,7 +37,7 @@ Public Class FormTests
 
     <Fact>
     Public Sub ViewSwitchesAllValueFields()
-        Dim Fields = {Main.nudRGB, Main.nudARGB, Main.nudAlpha, Main.nudRed, Main.nudGreen, Main.nudBlue, Main.nudLuma, Main.nudChromaCb, Main.ChromaCr}
+        Dim Fields = {Main.nudRGB, Main.nudARGB, Main.nudAlpha, Main.nudRed, Main.nudGreen, Main.nudBlue, Main.nudLuma, Main.nudChromaCb, Main.nudChromaCr}
         Main.radHex.Checked = True
         Assert.All(Fields, Sub(Field) Assert.True(Field.Hexadecimal))
         Main.radDec.Checked = True

@@ -48,7 +48,7 @@ Public Class YCbCrColourTests
         Main.nudAlpha.Value = 100
         Assert.Equal(CDec(&HFF0000), Main.nudRGB.Value)
         Assert.Equal(CDec(Color.FromArgb(100, 255, 0, 0).ToArgb), Main.nudARGB.Value)
-        Assert.Equal({77D, 85D, 256D}, {Main.nudLuma.Value, Main.nudChromaCb.Value, Main.ChromaCr.Value})
+        Assert.Equal({77D, 85D, 256D}, {Main.nudLuma.Value, Main.nudChromaCb.Value, Main.nudChromaCr.Value})
 
         Main.nudRGB.Value = &HFF
         Assert.Equal(Color.FromArgb(100, 0, 0, 255).ToArgb, Main.Color.ToArgb)
