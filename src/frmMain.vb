@@ -38,7 +38,7 @@ Public Class frmMain
         End Set
     End Property
 
-    Private Sub frmRGBWorker_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Working = False
         Color = Color.Black
         ' ToArgb is signed, so opaque colours are negative (opaque black is -16777216). This range
