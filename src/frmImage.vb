@@ -27,7 +27,7 @@ Public Class frmImage
     Private Sub tsmOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmOpen.Click
         Dim odlg As New OpenFileDialog
         odlg.Filter = "Bilddateien |*.bmp;*.jpg;*.png;*.gif;*.jpeg;*.BMP;*.JPG;*.PNG;*.GIF;*.JPEG"
-        If (odlg.ShowDialog()) = Windows.Forms.DialogResult.OK Then
+        If odlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Using img As Image = Image.FromFile(odlg.FileName)
                 SetImage(CType(img.Clone, Image))
             End Using

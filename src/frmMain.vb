@@ -88,8 +88,7 @@ Public Class frmMain
 
     Private Sub nudARGB_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudARGB.ValueChanged
         If Working Then Exit Sub
-        Dim NewColor As Integer = Convert.ToInt32(nudARGB.Value)
-        Color = Color.FromArgb(NewColor)
+        Color = Color.FromArgb(Convert.ToInt32(nudARGB.Value))
     End Sub
 
     Private Sub nudRGBPartsChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudRed.ValueChanged, nudGreen.ValueChanged, nudBlue.ValueChanged, nudAlpha.ValueChanged
